@@ -9,10 +9,6 @@ Public Class FormTests
         {"Button2", "ListBox4"}, {"Button6", "ListBox5"}, {"Button8", "ListBox6"},
         {"Button9", "ListBox7"}, {"Button5", "ListBox8"}, {"Button7", "ListBox9"}}
 
-    Private Shared Function OpenFormNames() As List(Of String)
-        Return Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name).ToList()
-    End Function
-
     Private Shared Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
@@ -24,7 +20,7 @@ Public Class FormTests
         Dim seen As List(Of String) = Nothing
         Dim idle As EventHandler = Sub(sender, e)
                                        If seen Is Nothing Then
-                                           seen = OpenFormNames()
+                                           seen = Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name).ToList()
                                            Application.OpenForms("tutorial").Close()
                                        End If
                                    End Sub
